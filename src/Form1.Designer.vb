@@ -17,6 +17,21 @@ Partial Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        Lbl_LocalIP = New Label With {.Text = System.Net.Dns.GetHostAddresses("")(0).ToString()}
+        Lbl_remoteIP = New Label With {.Text = "Remote IP"}
+        Txt_IP = New TextBox
+        Lbl_Port = New Label With {.Text = "Port"}
+        Txt_Port = New TextBox
+        Btn_Listen = New Button With {.Text = "Listen"}
+        Btn_Connect = New Button With {.Text = "Connect"}
+        Btn_Disconnect = New Button With {.Text = "Disconnect"}
+        Lbl_Status = New Label With {.AutoSize = True}
+        Dim panel As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True}
+        panel.Controls.AddRange({Lbl_LocalIP, Lbl_remoteIP, Txt_IP, Lbl_Port, Txt_Port, Btn_Listen, Btn_Connect, Btn_Disconnect, Lbl_Status})
+        Controls.Add(panel)
+    End Sub
+
     Friend WithEvents Lbl_LocalIP As Label
     Friend WithEvents Btn_Listen As Button
     Friend WithEvents Lbl_Status As Label
