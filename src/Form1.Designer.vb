@@ -18,7 +18,7 @@ Partial Class Form1
     Private components As System.ComponentModel.IContainer
 
     Private Sub InitializeComponent()
-        Lbl_LocalIP = New Label With {.Text = System.Net.Dns.GetHostAddresses("")(0).ToString()}
+        Lbl_LocalIP = New Label With {.Text = Net.Dns.GetHostAddresses("")(0).ToString()}
         Lbl_remoteIP = New Label With {.Text = "Remote IP"}
         Txt_IP = New TextBox
         Lbl_Port = New Label With {.Text = "Port"}
@@ -27,9 +27,8 @@ Partial Class Form1
         Btn_Connect = New Button With {.Text = "Connect"}
         Btn_Disconnect = New Button With {.Text = "Disconnect"}
         Lbl_Status = New Label With {.AutoSize = True}
-        Dim panel As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True}
-        panel.Controls.AddRange({Lbl_LocalIP, Lbl_remoteIP, Txt_IP, Lbl_Port, Txt_Port, Btn_Listen, Btn_Connect, Btn_Disconnect, Lbl_Status})
-        Controls.Add(panel)
+        Controls.Add(New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True})
+        Controls(0).Controls.AddRange({Lbl_LocalIP, Lbl_remoteIP, Txt_IP, Lbl_Port, Txt_Port, Btn_Listen, Btn_Connect, Btn_Disconnect, Lbl_Status})
     End Sub
 
     Friend WithEvents Lbl_LocalIP As Label
